@@ -1,0 +1,319 @@
+Partial Public Class Form_refuge
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Handles a click on tile 10. It marks the tile active, redraws every other tile from its
+    ''' solved flag, then loads the clues, used hints and accepted answers for the value number held
+    ''' in Value10_lbl. That number need not be 10: for example, Value10_lbl "3" loads the equality
+    ''' clues.
+    ''' </summary>
+    Private Sub Value10_pic_Click(sender As Object, e As EventArgs) Handles Value10_pic.Click
+        ' Tile 10 always gets the active image, whatever its solved state, so it is left out of
+        ' the solved/unsolved pass below.
+        Value10_pic.Image = My.Resources.activevalue
+
+        ' Only the exact text "1" counts as solved. Any other text, including empty, shows the
+        ' question-mark image. A solved tile shows one of its own value's clue pictures.
+        If Value1_solved_lbl.Text = "1" Then
+            Value1_pic.Image = My.Resources.freedom1
+        Else
+            Value1_pic.Image = My.Resources.q1
+        End If
+
+        If Value2_solved_lbl.Text = "1" Then
+            Value2_pic.Image = My.Resources.justice3
+        Else
+            Value2_pic.Image = My.Resources.q2
+        End If
+
+        If Value3_solved_lbl.Text = "1" Then
+            Value3_pic.Image = My.Resources.equality2
+        Else
+            Value3_pic.Image = My.Resources.q3
+        End If
+
+        If Value4_solved_lbl.Text = "1" Then
+            Value4_pic.Image = My.Resources.education3
+        Else
+            Value4_pic.Image = My.Resources.q4
+        End If
+
+        If Value5_solved_lbl.Text = "1" Then
+            Value5_pic.Image = My.Resources.diversity3
+        Else
+            Value5_pic.Image = My.Resources.q5
+        End If
+
+        If Value6_solved_lbl.Text = "1" Then
+            Value6_pic.Image = My.Resources.humanrights1
+        Else
+            Value6_pic.Image = My.Resources.q6
+        End If
+
+        If Value7_solved_lbl.Text = "1" Then
+            Value7_pic.Image = My.Resources.coexistence1
+        Else
+            Value7_pic.Image = My.Resources.q7
+        End If
+
+        If Value8_solved_lbl.Text = "1" Then
+            Value8_pic.Image = My.Resources.peace2
+        Else
+            Value8_pic.Image = My.Resources.q8
+        End If
+
+        If Value9_solved_lbl.Text = "1" Then
+            Value9_pic.Image = My.Resources.love2
+        Else
+            Value9_pic.Image = My.Resources.q9
+        End If
+
+        If Value11_solved_lbl.Text = "1" Then
+            Value11_pic.Image = My.Resources.solidarity2
+        Else
+            Value11_pic.Image = My.Resources.q11
+        End If
+
+        If Value12_solved_lbl.Text = "1" Then
+            Value12_pic.Image = My.Resources.movement1
+        Else
+            Value12_pic.Image = My.Resources.q12
+        End If
+
+
+        ' Reset the second and third clue boxes before loading. This keeps hint state from a
+        ' previously selected value from carrying over, since the branches below change them only
+        ' when Value10_helps_lbl is "2" or "3". After the reset, only the second box is clickable.
+        Value2_que.Image = My.Resources.h1
+        Value2_que.Enabled = True
+        Value3_que.Image = My.Resources.h1
+        Value3_que.Enabled = False
+        ' Clear the typed text so an answer entered for the previous value is not left in place
+        ' for the new one.
+        Value_answer_txt.Text = ""
+
+
+        ' Value10_lbl is compared as text, so only "1" to "12" written exactly like that match.
+        ' Anything else, such as "01" or empty, leaves the answer labels, Value_current_lbl and
+        ' the first clue as the last selection set them.
+        If Value10_lbl.Text = "1" Then
+            ' Three accepted spellings of the same answer: normal case with accent, all capitals
+            ' without accent marks, and all lower case with accent.
+            lbl_answer1.Text = "Ελευθερία"
+            lbl_answer2.Text = "ΕΛΕΥΘΕΡΙΑ"
+            lbl_answer3.Text = "ελευθερία"
+            ' Records which value's answers and clues are now loaded.
+            Value_current_lbl.Text = "1"
+            Value1_que.Image = My.Resources.freedom1
+            Value2_que.Enabled = True
+            ' The extra hint label is shown only for values 6 and 12, the two answers made of two
+            ' words.
+            lbl_hint1.Visible = False
+            ' Value10_helps_lbl "2" means the second clue has been revealed: its box is disabled
+            ' and the third box becomes clickable. "3" means both extra clues have been revealed
+            ' and the third box is disabled. Any other text keeps the reset state, with only the
+            ' first clue shown.
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.freedom2
+                Value3_que.Image = My.Resources.freedom3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "2" Then
+            lbl_answer1.Text = "Δικαιοσύνη"
+            lbl_answer2.Text = "ΔΙΚΑΙΟΣΥΝΗ"
+            lbl_answer3.Text = "δικαιοσύνη"
+            Value_current_lbl.Text = "2"
+            Value1_que.Image = My.Resources.justice1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.justice2
+                Value3_que.Image = My.Resources.justice3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "3" Then
+            lbl_answer1.Text = "Ισότητα"
+            lbl_answer2.Text = "ΙΣΟΤΗΤΑ"
+            lbl_answer3.Text = "ισότητα"
+            Value_current_lbl.Text = "3"
+            Value1_que.Image = My.Resources.equality1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.equality2
+                Value3_que.Image = My.Resources.equality3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "4" Then
+            lbl_answer1.Text = "Εκπαίδευση"
+            lbl_answer2.Text = "ΕΚΠΑΙΔΕΥΣΗ"
+            lbl_answer3.Text = "εκπαίδευση"
+            Value_current_lbl.Text = "4"
+            Value1_que.Image = My.Resources.education1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.education2
+                Value3_que.Image = My.Resources.education3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "5" Then
+            lbl_answer1.Text = "Διαφορετικότητα"
+            lbl_answer2.Text = "ΔΙΑΦΟΡΕΤΙΚΟΤΗΤΑ"
+            lbl_answer3.Text = "διαφορετικότητα"
+            Value_current_lbl.Text = "5"
+            Value1_que.Image = My.Resources.diversity1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.diversity2
+                Value3_que.Image = My.Resources.diversity3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "6" Then
+            ' Two-word answer: the space is part of each accepted spelling.
+            lbl_answer1.Text = "Ανθρώπινα Δικαιώματα"
+            lbl_answer2.Text = "ΑΝΘΡΩΠΙΝΑ ΔΙΚΑΙΩΜΑΤΑ"
+            lbl_answer3.Text = "ανθρώπινα δικαιώματα"
+            Value_current_lbl.Text = "6"
+            Value1_que.Image = My.Resources.humanrights1
+            Value2_que.Enabled = True
+            ' Visible here, unlike the single-word values.
+            lbl_hint1.Visible = True
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.humanrights2
+                Value3_que.Image = My.Resources.humanrights3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "7" Then
+            lbl_answer1.Text = "Συνύπαρξη"
+            lbl_answer2.Text = "ΣΥΝΥΠΑΡΞΗ"
+            lbl_answer3.Text = "συνύπαρξη"
+            Value_current_lbl.Text = "7"
+            Value1_que.Image = My.Resources.coexistence1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.coexistence2
+                Value3_que.Image = My.Resources.coexistence3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "8" Then
+            lbl_answer1.Text = "Ειρήνη"
+            lbl_answer2.Text = "ΕΙΡΗΝΗ"
+            lbl_answer3.Text = "ειρήνη"
+            Value_current_lbl.Text = "8"
+            Value1_que.Image = My.Resources.peace1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.peace2
+                Value3_que.Image = My.Resources.peace3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "9" Then
+            lbl_answer1.Text = "Αγάπη"
+            lbl_answer2.Text = "ΑΓΑΠΗ"
+            lbl_answer3.Text = "αγάπη"
+            Value_current_lbl.Text = "9"
+            Value1_que.Image = My.Resources.love1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.love2
+                Value3_que.Image = My.Resources.love3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "10" Then
+            lbl_answer1.Text = "Ασφάλεια"
+            lbl_answer2.Text = "ΑΣΦΑΛΕΙΑ"
+            lbl_answer3.Text = "ασφάλεια"
+            Value_current_lbl.Text = "10"
+            Value1_que.Image = My.Resources.safety1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.safety2
+                Value3_que.Image = My.Resources.safety3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "11" Then
+            lbl_answer1.Text = "Αλληλεγγύη"
+            lbl_answer2.Text = "ΑΛΛΗΛΕΓΓΥΗ"
+            lbl_answer3.Text = "αλληλεγγύη"
+            Value_current_lbl.Text = "11"
+            Value1_que.Image = My.Resources.solidarity1
+            Value2_que.Enabled = True
+            lbl_hint1.Visible = False
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.solidarity2
+                Value3_que.Image = My.Resources.solidarity3
+                Value3_que.Enabled = False
+            End If
+        ElseIf Value10_lbl.Text = "12" Then
+            ' Two-word answer: the space is part of each accepted spelling.
+            lbl_answer1.Text = "Ελεύθερη Μετακίνηση"
+            lbl_answer2.Text = "ΕΛΕΥΘΕΡΗ ΜΕΤΑΚΙΝΗΣΗ"
+            lbl_answer3.Text = "ελεύθερη μετακίνηση"
+            Value_current_lbl.Text = "12"
+            Value1_que.Image = My.Resources.movement1
+            Value2_que.Enabled = True
+            ' Visible here, unlike the single-word values.
+            lbl_hint1.Visible = True
+            If Value10_helps_lbl.Text = "2" Then
+                Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
+                Value3_que.Enabled = True
+            ElseIf Value10_helps_lbl.Text = "3" Then
+                Value2_que.Image = My.Resources.movement2
+                Value3_que.Image = My.Resources.movement3
+                Value3_que.Enabled = False
+            End If
+        End If
+    End Sub
+
+End Class
