@@ -1,0 +1,45 @@
+''' <summary>One test for each job that the program offers (J1 to J10).</summary>
+Public Class JobsTests
+
+    <Fact>
+    Public Sub J1_StartShowsTheIntroScreenWithThreeCharacters()
+        Dim title As String = Nothing
+        Dim characters As New List(Of String)
+        Dim ended = RunProgram(Sub()
+                                   Dim intro = Forms.Form_intro
+                                   title = If(intro.Visible, intro.Text, Nothing)
+                                   characters.AddRange({Shown(intro.PictureBox2), Shown(intro.PictureBox3), Shown(intro.PictureBox4)})
+                                   intro.Close()
+                               End Sub)
+        Assert.Equal("Modern Odyssey - SyreLia", title)
+        Assert.Equal({"refugee", "immigrant", "traveler"}, characters)
+        Assert.True(ended, "closing the intro screen, the main form, ends the program")
+    End Sub
+
+    <Theory>
+    <InlineData("PictureBox2", "Πρόσφυγας", "refugee")>
+    <InlineData("PictureBox3", "Μετανάστης", "immigrant")>
+    <InlineData("PictureBox4", "Ταξιδιώτης", "traveler")>
+    Public Sub J2_ChoosingACharacterOpensTheGameScreen(picture As String, caption As String, image As String)
+        Dim game = PickCharacter(picture)
+        Assert.True(game.Visible)
+        Assert.Equal(caption, game.CharacterType_lbl.Text)
+        Assert.Equal(image, Shown(game.PictureBox2))
+        Assert.True(game.btn_Start.Visible)
+        Assert.False(Forms.Form_intro.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub J10_ExitGameClosesBothScreensAndEndsTheProgram()
+        Dim intro As Form = Nothing, game As Global.ModernOdyssey.Form_refuge = Nothing
+        Dim ended = RunProgram(Sub()
+                                   intro = Forms.Form_intro
+                                   Click(intro.Controls("PictureBox2"))
+                                   game = Forms.Form_refuge
+                                   Click(game.Button2)
+                               End Sub)
+        Assert.True(ended, "Exit Game ends the program")
+        Assert.True(game.IsDisposed)
+        Assert.True(intro.IsDisposed)
+    End Sub
+End Class
