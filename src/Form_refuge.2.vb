@@ -109,15 +109,18 @@ Partial Public Class Form_refuge
         '---------------------------------
         'Initialize walking of label info
         '---------------------------------
-        If lblinfo_2.Location.X = -700 Then
+        ' The steps are read off the label's right edge (its left edge plus 680 unscaled), and each
+        ' is met once it is passed, since the form's scaling moves and widens the label.
+        If lblinfo_2.Right <= -20 Then
             Timer3_movingintro.Enabled = False
-        ElseIf lblinfo_2.Location.X = -300 Then
+        ElseIf lblinfo_2.Right <= 380 Then
             lblinfo_1.Visible = True
-        ElseIf lblinfo_2.Location.X = -100 Then
+        ElseIf lblinfo_2.Right <= 580 AndAlso lblinfo_2.Right > 570 Then
+            ' Only on the tick that passes this step, so a click that has hidden Button1 stands.
             Button1.Visible = True
         End If
-        ' This shift also runs on the tick that disables the timer, so the label comes to rest at
-        ' -710.
+        ' This shift also runs on the tick that disables the timer, so the label comes to rest 10
+        ' pixels past that last step, out of sight.
         lblinfo_2.Left = lblinfo_2.Left - 10
     End Sub
 

@@ -1,3 +1,5 @@
+Imports System.Drawing
+
 ''' <summary>One test for each job that the program offers (J1 to J10).</summary>
 Public Class JobsTests
 
@@ -27,6 +29,40 @@ Public Class JobsTests
         Assert.Equal(image, Shown(game.PictureBox2))
         Assert.True(game.btn_Start.Visible)
         Assert.False(Forms.Form_intro.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub J3_StartTypesTheIntroductionLetterByLetterThenBlinksContinue()
+        Dim game = PickCharacter()
+        Click(game.btn_Start)
+        Assert.False(game.btn_Start.Visible)
+        Dim lengths As New HashSet(Of Integer)
+        Assert.True(WaitUntil(Function()
+                                  lengths.Add(game.lblinfo_2.Text.Length)
+                                  Return game.btn_typewriting_ok.Visible
+                              End Function))
+        Assert.True(lengths.Count > 100, "the text grows letter by letter")
+        Assert.StartsWith("Οι στόχοι και οι αξίες της ΕΕ", game.lblinfo_2.Text)
+        Assert.EndsWith("την αλληλεγγύη και την ισότητα.", game.lblinfo_2.Text)
+        Dim colors As New HashSet(Of Color)
+        WaitUntil(Function()
+                      colors.Add(game.btn_typewriting_ok.BackColor)
+                      Return colors.Count = 2
+                  End Function, 2)
+        Assert.Equal({Color.White, Color.Yellow}, colors.OrderBy(Function(c) c.Name))
+    End Sub
+
+    <Fact>
+    Public Sub J4_ContinueSlidesTheTextOffThenShowsTheInstructionAndPlay()
+        Dim game = ReadIntro()
+        Click(game.btn_typewriting_ok)
+        Assert.False(game.btn_typewriting_ok.Visible)
+        Assert.True(WaitUntil(Function() game.Button1.Visible))
+        Click(game.Button1)
+        Assert.True(WaitUntil(Function() Not game.Timer3_movingintro.Enabled))
+        Assert.True(game.lblinfo_2.Right < 0, "the text has left the screen")
+        Assert.True(game.lblinfo_1.Visible)
+        Assert.False(game.Button1.Visible, "ΠΑΙΞΕ, once clicked, stays hidden")
     End Sub
 
     <Fact>

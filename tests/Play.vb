@@ -75,6 +75,14 @@ Friend Module Play
         Return Forms.Form_refuge
     End Function
 
+    ''' <summary>Reads the introduction to its end: Έναρξη, then the typewriting.</summary>
+    Friend Function ReadIntro() As Global.ModernOdyssey.Form_refuge
+        Dim game = PickCharacter()
+        Click(game.btn_Start)
+        Assert.True(WaitUntil(Function() game.btn_typewriting_ok.Visible))
+        Return game
+    End Function
+
     ''' <summary>The name of the resource image that a picture shows, found by its content.</summary>
     Friend Function Shown(picture As PictureBox) As String
         Dim resources = Global.ModernOdyssey.My.Resources.ResourceManager.GetResourceSet(CultureInfo.InvariantCulture, True, True)
