@@ -157,6 +157,15 @@ Partial Public Class Form_refuge
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' With every value solved, the character and the points go on to level 2, and no new
+        ' round starts.
+        If Timer2_startgame_lbl.Text = "0" Then
+            lvl2.PictureBox2.Image = PictureBox2.Image
+            lvl2.CharacterType_lbl.Text = CharacterType_lbl.Text
+            lvl2.Vathmologia_lbl.Text = Vathmologia_lbl.Text
+            lvl2.Show()
+            Exit Sub
+        End If
 
         ' The tile numbers are restored before the tiles are revealed, so each tile shows its
         ' number as it appears.

@@ -66,6 +66,26 @@ Public Class JobsTests
     End Sub
 
     <Fact>
+    Public Sub J9_SolvingTheLastValueThenPlayOpensLevel2WithCharacterAndPoints()
+        Dim game = StartRound("PictureBox4")
+        For number = 1 To 11
+            Solve(game, number)
+        Next
+        Assert.False(game.Button1.Visible)
+        Solve(game, 12)
+        Assert.True(game.Button1.Visible)
+        Click(game.Button1)
+        Dim level2 = Forms.lvl2
+        Assert.True(level2.Visible)
+        Assert.Equal("Ταξιδιώτης", level2.CharacterType_lbl.Text)
+        Assert.Equal("traveler", Shown(level2.PictureBox2))
+        Assert.Equal("100", level2.Vathmologia_lbl.Text)
+        Assert.False(game.Timer2_startgame.Enabled, "no new round starts")
+        level2.Close()
+        Assert.True(game.Visible)
+    End Sub
+
+    <Fact>
     Public Sub J10_ExitGameClosesBothScreensAndEndsTheProgram()
         Dim intro As Form = Nothing, game As Global.ModernOdyssey.Form_refuge = Nothing
         Dim ended = RunProgram(Sub()

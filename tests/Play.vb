@@ -11,6 +11,9 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Play
 
+    ''' <summary>The twelve values in tile order, as the player types them.</summary>
+    Friend ReadOnly Values As String() = {"Ελευθερία", "Δικαιοσύνη", "Ισότητα", "Εκπαίδευση", "Διαφορετικότητα", "Ανθρώπινα Δικαιώματα", "Συνύπαρξη", "Ειρήνη", "Αγάπη", "Ασφάλεια", "Αλληλεγγύη", "Ελεύθερη Μετακίνηση"}
+
     Friend ReadOnly Property Forms As Global.ModernOdyssey.My.MyProject.MyForms
         Get
             Return Global.ModernOdyssey.My.MyProject.Forms
@@ -76,12 +79,35 @@ Friend Module Play
     End Function
 
     ''' <summary>Reads the introduction to its end: Έναρξη, then the typewriting.</summary>
-    Friend Function ReadIntro() As Global.ModernOdyssey.Form_refuge
-        Dim game = PickCharacter()
+    Friend Function ReadIntro(Optional picture As String = "PictureBox2") As Global.ModernOdyssey.Form_refuge
+        Dim game = PickCharacter(picture)
         Click(game.btn_Start)
         Assert.True(WaitUntil(Function() game.btn_typewriting_ok.Visible))
         Return game
     End Function
+
+    ''' <summary>Plays the introduction through, then ΠΑΙΞΕ, and waits for the board.</summary>
+    Friend Function StartRound(Optional picture As String = "PictureBox2") As Global.ModernOdyssey.Form_refuge
+        Dim game = ReadIntro(picture)
+        Click(game.btn_typewriting_ok)
+        Assert.True(WaitUntil(Function() game.Button1.Visible))
+        Click(game.Button1)
+        Assert.True(WaitUntil(Function() game.Values_answer_btn.Visible))
+        Return game
+    End Function
+
+    Friend Function Tile(game As Global.ModernOdyssey.Form_refuge, number As Integer) As PictureBox
+        Return CType(game.Controls("Value" & number & "_pic"), PictureBox)
+    End Function
+
+    ''' <summary>Picks a tile, asks for its second and third clues as needed, and answers.</summary>
+    Friend Sub Solve(game As Global.ModernOdyssey.Form_refuge, number As Integer, Optional clues As Integer = 1, Optional answer As String = Nothing)
+        Click(Tile(game, number))
+        If clues >= 2 Then Click(game.Value2_que)
+        If clues = 3 Then Click(game.Value3_que)
+        game.Value_answer_txt.Text = If(answer, Values(number - 1))
+        Click(game.Values_answer_btn)
+    End Sub
 
     ''' <summary>The name of the resource image that a picture shows, found by its content.</summary>
     Friend Function Shown(picture As PictureBox) As String
