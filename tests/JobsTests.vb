@@ -66,6 +66,57 @@ Public Class JobsTests
     End Sub
 
     <Fact>
+    Public Sub J5_PlayTurnsTheTilesIntoQuestionsOneByOne()
+        Dim game = ReadIntro()
+        Click(game.btn_typewriting_ok)
+        Assert.True(WaitUntil(Function() game.Button1.Visible))
+        Click(game.Button1)
+        Assert.Equal("4", game.Vathmologia_lbl.Text)
+        Dim tiles = Enumerable.Range(1, 12).Select(Function(n) Tile(game, n)).ToList()
+        Dim clickable As New HashSet(Of Integer)
+        Assert.True(WaitUntil(Function()
+                                  clickable.Add(tiles.TakeWhile(Function(t) t.Enabled).Count())
+                                  Return game.Values_answer_btn.Visible
+                              End Function))
+        Assert.Equal(Enumerable.Range(0, 13), clickable.OrderBy(Function(n) n))
+        Assert.Equal(Enumerable.Range(1, 12).Select(Function(n) "q" & n), tiles.Select(Function(t) Shown(t)))
+        Assert.True(game.Value1_que.Visible AndAlso game.Value2_que.Visible AndAlso game.Value3_que.Visible AndAlso game.Value_answer_txt.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub J6_PickingATileShowsItActiveWithTheFirstClueOfItsValue()
+        Dim game = StartRound()
+        Click(Tile(game, 6))
+        Assert.Equal("activevalue", Shown(Tile(game, 6)))
+        Assert.Equal("q5", Shown(Tile(game, 5)))
+        Assert.Equal("humanrights1", Shown(game.Value1_que))
+        Assert.Equal({"Ανθρώπινα Δικαιώματα", "ΑΝΘΡΩΠΙΝΑ ΔΙΚΑΙΩΜΑΤΑ", "ανθρώπινα δικαιώματα"}, {game.lbl_answer1.Text, game.lbl_answer2.Text, game.lbl_answer3.Text})
+        Assert.True(game.lbl_hint1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub J7_AskingForCluesShowsTheSecondThenTheThirdPicture()
+        Dim game = StartRound()
+        Click(Tile(game, 1))
+        Click(game.Value2_que)
+        Assert.Equal("freedom2", Shown(game.Value2_que))
+        Assert.Equal("2", game.Value1_helps_lbl.Text)
+        Click(game.Value3_que)
+        Assert.Equal("freedom3", Shown(game.Value3_que))
+        Assert.Equal("3", game.Value1_helps_lbl.Text)
+    End Sub
+
+    <Fact>
+    Public Sub J8_ARightAnswerBlinksSolvesAndLocksTheTileAndScores()
+        Dim game = StartRound()
+        Solve(game, 1)
+        Assert.Equal(2, Blinks(game.Correct_lbl, game.Timer6_correctblink))
+        Assert.Equal("freedom1", Shown(Tile(game, 1)))
+        Assert.False(Tile(game, 1).Enabled)
+        Assert.Equal("12", game.Vathmologia_lbl.Text)
+    End Sub
+
+    <Fact>
     Public Sub J9_SolvingTheLastValueThenPlayOpensLevel2WithCharacterAndPoints()
         Dim game = StartRound("PictureBox4")
         For number = 1 To 11

@@ -43,7 +43,7 @@ Friend Module Play
 
     ''' <summary>
     ''' Starts the program through My.Application, runs a step once its first form is up, and
-    ''' returns True when the program then ends by itself; after ten seconds it is closed.
+    ''' returns True when the program then ends by itself; after ten seconds its forms are closed.
     ''' </summary>
     Friend Function RunProgram(onStart As Action) As Boolean
         NewForms()
@@ -51,7 +51,9 @@ Friend Module Play
         Dim guard As New Timer With {.Interval = 10000}
         AddHandler guard.Tick, Sub()
                                    endedByItself = False
-                                   Forms.Form_intro.Close()
+                                   For Each form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       form.Close()
+                                   Next
                                End Sub
         Dim onIdle As EventHandler = Sub()
                                          If Not started AndAlso Application.OpenForms.Count > 0 Then
@@ -108,6 +110,17 @@ Friend Module Play
         game.Value_answer_txt.Text = If(answer, Values(number - 1))
         Click(game.Values_answer_btn)
     End Sub
+
+    ''' <summary>Counts how often a label is shown while its blink timer runs.</summary>
+    Friend Function Blinks(label As Label, timer As Timer) As Integer
+        Dim count = 0, wasShown = label.Visible
+        WaitUntil(Function()
+                      If label.Visible AndAlso Not wasShown Then count += 1
+                      wasShown = label.Visible
+                      Return Not timer.Enabled
+                  End Function)
+        Return If(label.Visible, -1, count)
+    End Function
 
     ''' <summary>The name of the resource image that a picture shows, found by its content.</summary>
     Friend Function Shown(picture As PictureBox) As String
