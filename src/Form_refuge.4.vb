@@ -101,6 +101,12 @@ Partial Public Class Form_refuge
             ' The label is reset to "0" so that a later answer with an unmatched current value
             ' adds nothing rather than reusing this one's points.
             VathmologiaPlus_lbl.Text = "0"
+            ' The stored answers and the current value go back to their start, so pressing the
+            ' button again does not score this value a second time.
+            lbl_answer1.Text = "Answer1"
+            lbl_answer2.Text = "Answer2"
+            lbl_answer3.Text = "Answer3"
+            Value_current_lbl.Text = "0"
             ' Timer2_startgame_lbl counts the values still unsolved, and each correct answer takes
             ' one off. In VB the UInteger minus the Integer literal is computed as Long, so going
             ' below zero gives "-1" instead of overflowing.

@@ -114,6 +114,10 @@ Public Class JobsTests
         Assert.Equal("freedom1", Shown(Tile(game, 1)))
         Assert.False(Tile(game, 1).Enabled)
         Assert.Equal("12", game.Vathmologia_lbl.Text)
+        Click(game.Values_answer_btn)
+        Assert.Equal(2, Blinks(game.False_lbl, game.Timer5_falseblink))
+        Assert.Equal("12", game.Vathmologia_lbl.Text)
+        Assert.Equal("11", game.Timer2_startgame_lbl.Text)
     End Sub
 
     <Fact>
