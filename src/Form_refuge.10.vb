@@ -111,15 +111,15 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.freedom1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            ' Value8_helps_lbl tells how far the clues for this tile are unlocked. "2" shows the
+            ' The value's helps label tells how far its clues are unlocked. "2" shows the
             ' second clue and passes clicking on to the third box. "3" shows both extra clues and
             ' locks the third box. Any other text leaves only the first clue shown, with the
             ' second box clickable.
-            If Value8_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
@@ -133,11 +133,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.justice1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
@@ -151,11 +151,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.equality1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
@@ -169,11 +169,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.education1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
@@ -187,11 +187,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.diversity1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
@@ -207,11 +207,11 @@ Partial Public Class Form_refuge
             ' The extra hint label is shown only for values 6 and 12, the two answers of two
             ' words. Every other branch hides it.
             lbl_hint1.Visible = True
-            If Value8_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -226,11 +226,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.coexistence1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
@@ -260,11 +260,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.love1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
@@ -277,11 +277,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.safety1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
@@ -294,11 +294,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.solidarity1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value8_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
@@ -311,11 +311,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.movement1
             Value2_que.Enabled = True
             lbl_hint1.Visible = True
-            If Value8_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value8_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False

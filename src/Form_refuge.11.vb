@@ -117,11 +117,11 @@ Partial Public Class Form_refuge
 
             ' At help level "2" the second picture is revealed and its box disabled, so its Click
             ' no longer fires, and the third box becomes clickable instead.
-            If Value9_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
@@ -137,11 +137,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
@@ -158,11 +158,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
@@ -179,11 +179,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
@@ -200,11 +200,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
@@ -221,11 +221,11 @@ Partial Public Class Form_refuge
             ' Set to True here and in set 12, the two answers made of two words.
             lbl_hint1.Visible = True
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -241,11 +241,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
@@ -262,11 +262,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
@@ -302,11 +302,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
@@ -322,11 +322,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
@@ -342,11 +342,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = True
 
-            If Value9_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value9_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False

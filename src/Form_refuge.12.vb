@@ -83,7 +83,7 @@ Partial Public Class Form_refuge
 
         ' Reset the second and third clue boxes before loading. This keeps hint state from a
         ' previously selected value from carrying over, since the branches below change them only
-        ' when Value10_helps_lbl is "2" or "3". After the reset, only the second box is clickable.
+        ' when the value's helps label is "2" or "3". After the reset, only the second box is clickable.
         Value2_que.Image = My.Resources.h1
         Value2_que.Enabled = True
         Value3_que.Image = My.Resources.h1
@@ -109,15 +109,15 @@ Partial Public Class Form_refuge
             ' The extra hint label is shown only for values 6 and 12, the two answers made of two
             ' words.
             lbl_hint1.Visible = False
-            ' Value10_helps_lbl "2" means the second clue has been revealed: its box is disabled
+            ' A helps label of "2" means the second clue has been revealed: its box is disabled
             ' and the third box becomes clickable. "3" means both extra clues have been revealed
             ' and the third box is disabled. Any other text keeps the reset state, with only the
             ' first clue shown.
-            If Value10_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
@@ -130,11 +130,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.justice1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
@@ -147,11 +147,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.equality1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
@@ -164,11 +164,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.education1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
@@ -181,11 +181,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.diversity1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
@@ -200,11 +200,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             ' Visible here, unlike the single-word values.
             lbl_hint1.Visible = True
-            If Value10_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -217,11 +217,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.coexistence1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
@@ -234,11 +234,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.peace1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
@@ -251,11 +251,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.love1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
@@ -285,11 +285,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.solidarity1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value10_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
@@ -304,11 +304,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             ' Visible here, unlike the single-word values.
             lbl_hint1.Visible = True
-            If Value10_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value10_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False

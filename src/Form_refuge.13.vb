@@ -51,15 +51,15 @@ Partial Public Class Form_refuge
             ' The hint label stays hidden here. It is made visible only in the branches for "6"
             ' and "12", the two answers made of two words.
             lbl_hint1.Visible = False
-            ' Value11_helps_lbl holds how many picture clues have already been revealed for this
+            ' The value's helps label holds how many picture clues have already been revealed for this
             ' value. With "2", clue 2 is shown, its button is locked and clue 3 is unlocked. With
             ' "3", clues 2 and 3 are both shown and clue 3 is locked. Any other text, including
             ' empty, leaves only clue 1 and the reset state above.
-            If Value11_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
@@ -73,11 +73,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.justice1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
@@ -91,11 +91,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.equality1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
@@ -109,11 +109,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.education1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
@@ -127,11 +127,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.diversity1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
@@ -147,11 +147,11 @@ Partial Public Class Form_refuge
             ' One of the two values whose answer has two words. This branch and the "12" branch
             ' are the only ones that show the hint.
             lbl_hint1.Visible = True
-            If Value11_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -165,11 +165,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.coexistence1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
@@ -183,11 +183,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.peace1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
@@ -201,11 +201,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.love1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
@@ -219,11 +219,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.safety1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value11_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
@@ -256,11 +256,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             ' Shown for this two-word answer, as for "6".
             lbl_hint1.Visible = True
-            If Value11_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value11_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False

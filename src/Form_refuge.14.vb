@@ -112,11 +112,11 @@ Partial Public Class Form_refuge
             ' With count "2", the second hint picture is shown and its box locked, and the third
             ' box is unlocked for the next hint. With count "3", both pictures are shown and the
             ' third box is locked. In that case Value2_que keeps Enabled = True from above.
-            If Value12_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
@@ -131,11 +131,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
@@ -150,11 +150,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
@@ -169,11 +169,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
@@ -188,11 +188,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
@@ -210,11 +210,11 @@ Partial Public Class Form_refuge
 
             ' Shown here because the answer has two words.
             lbl_hint1.Visible = True
-            If Value12_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -229,11 +229,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
@@ -248,11 +248,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
@@ -267,11 +267,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
@@ -286,11 +286,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
@@ -305,11 +305,11 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value12_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value12_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False

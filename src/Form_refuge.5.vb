@@ -117,16 +117,16 @@ Partial Public Class Form_refuge
             ' answers are two words, show it.
             lbl_hint1.Visible = False
 
-            ' Value3_helps_lbl remembers how far the helps for this tile have gone, so clues
+            ' The value's helps label remembers how far its helps have gone, so clues
             ' already revealed show again on return. "2" means the second clue was revealed, and
             ' "3" means both were.
-            If Value3_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 ' With the second clue shown, its button is locked and the third becomes
                 ' available, keeping the helps in order.
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 Value3_que.Image = My.Resources.freedom3
                 Value2_que.Image = My.Resources.freedom2
                 ' With all three clues shown, the third button is locked. Value2_que keeps the
@@ -145,12 +145,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value3_que.Image = My.Resources.justice3
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Enabled = False
@@ -185,12 +185,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
@@ -205,12 +205,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
@@ -226,12 +226,12 @@ Partial Public Class Form_refuge
             ' The hint is visible here because this answer is two words. Value 12 does the same.
             lbl_hint1.Visible = True
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -246,12 +246,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
@@ -266,12 +266,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
@@ -286,12 +286,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
@@ -308,12 +308,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
@@ -328,12 +328,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
@@ -348,12 +348,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
             lbl_hint1.Visible = True
 
-            If Value3_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value3_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False

@@ -57,11 +57,11 @@ Partial Public Class Form_refuge
             ' The helps level counts the clues already revealed. At "2" the second picture is
             ' shown and its box disabled, which enables the third. At "3" both pictures are shown
             ' and the third box is disabled, so no further clue can be opened.
-            If Value5_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
@@ -74,11 +74,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.justice1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
@@ -91,11 +91,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.equality1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value3_que.Image = My.Resources.equality3
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Enabled = False
@@ -108,11 +108,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.education1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value3_que.Image = My.Resources.education3
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Enabled = False
@@ -144,11 +144,11 @@ Partial Public Class Form_refuge
             ' The hint label is shown only for values 6 and 12, the two answers made of two words.
             ' Every other branch hides it.
             lbl_hint1.Visible = True
-            If Value5_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -161,11 +161,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.coexistence1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
@@ -178,11 +178,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.peace1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
@@ -195,11 +195,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.love1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
@@ -212,11 +212,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.safety1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
@@ -229,11 +229,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.solidarity1
             Value2_que.Enabled = True
             lbl_hint1.Visible = False
-            If Value5_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
@@ -247,11 +247,11 @@ Partial Public Class Form_refuge
             Value1_que.Image = My.Resources.movement1
             Value2_que.Enabled = True
             lbl_hint1.Visible = True
-            If Value5_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
-            ElseIf Value5_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False

@@ -4,7 +4,7 @@ Partial Public Class Form_refuge
     ''' <summary>
     ''' Makes slot 6 the active value. It repaints every other slot by its solved flag and resets
     ''' the hint pictures and the answer box. It then loads the word whose number is in Value6_lbl,
-    ''' with as many hints as Value6_helps_lbl says are unlocked.
+    ''' with as many hints as that word's helps label says are unlocked.
     ''' </summary>
     Private Sub Value6_pic_Click(sender As System.Object, e As System.EventArgs) Handles Value6_pic.Click
 
@@ -156,13 +156,13 @@ Partial Public Class Form_refuge
 
             ' "2" means the second hint is revealed. Its picture shows and its button locks, and
             ' the third hint becomes clickable.
-            If Value6_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
 
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 ' "3" means both extra hints are revealed, so both pictures load and the third
                 ' hint button locks.
                 Value2_que.Image = My.Resources.freedom2
@@ -188,12 +188,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
 
@@ -217,13 +217,13 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
 
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Image = My.Resources.equality3
 
@@ -247,12 +247,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
 
@@ -275,12 +275,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
 
@@ -332,12 +332,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value7_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
                 Value3_que.Image = My.Resources.coexistence3
 
@@ -360,12 +360,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
 
@@ -388,12 +388,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
 
@@ -417,12 +417,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
 
@@ -445,12 +445,12 @@ Partial Public Class Form_refuge
 
             lbl_hint1.Visible = False
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
 
@@ -474,12 +474,12 @@ Partial Public Class Form_refuge
             ' Shown here because this answer is two words.
             lbl_hint1.Visible = True
 
-            If Value6_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value6_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
 

@@ -3,7 +3,7 @@ Partial Public Class Form_refuge
 
     ''' <summary>
     ''' Click handler for tile 7. Value7_lbl holds a value number "1" to "12" that picks whose clues
-    ''' and answer spellings are loaded. Value7_helps_lbl holds how many clues are already revealed:
+    ''' and answer spellings are loaded. That value's helps label holds how many clues are revealed:
     ''' "2" or "3", and anything else means only the first.
     ''' </summary>
     Private Sub Value7_pic_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Value7_pic.Click
@@ -103,12 +103,12 @@ Partial Public Class Form_refuge
             lbl_hint1.Visible = False
             ' "2" means clue 2 is revealed. Its image is shown and its slot locked, and slot 3 is
             ' unlocked for the next reveal.
-            If Value7_helps_lbl.Text = "2" Then
+            If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value1_helps_lbl.Text = "3" Then
                 ' "3" means all three clues are revealed, so slot 3 shows its image and is locked.
                 Value2_que.Image = My.Resources.freedom2
                 Value3_que.Image = My.Resources.freedom3
@@ -127,12 +127,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value2_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.justice2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
@@ -150,12 +150,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value3_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.equality2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
@@ -173,12 +173,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value4_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.education2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
@@ -198,12 +198,12 @@ Partial Public Class Form_refuge
 
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value5_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
@@ -224,12 +224,12 @@ Partial Public Class Form_refuge
 
             ' The hint is shown for this two-word value.
             lbl_hint1.Visible = True
-            If Value7_helps_lbl.Text = "2" Then
+            If Value6_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
@@ -275,12 +275,12 @@ Partial Public Class Form_refuge
 
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value8_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.peace2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
@@ -299,12 +299,12 @@ Partial Public Class Form_refuge
 
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value9_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.love2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
@@ -325,12 +325,12 @@ Partial Public Class Form_refuge
 
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value10_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.safety2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
@@ -351,12 +351,12 @@ Partial Public Class Form_refuge
 
 
             lbl_hint1.Visible = False
-            If Value7_helps_lbl.Text = "2" Then
+            If Value11_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
@@ -376,12 +376,12 @@ Partial Public Class Form_refuge
             Value2_que.Enabled = True
 
             lbl_hint1.Visible = True
-            If Value7_helps_lbl.Text = "2" Then
+            If Value12_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.movement2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
 
-            ElseIf Value7_helps_lbl.Text = "3" Then
+            ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
