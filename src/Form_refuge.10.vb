@@ -113,7 +113,7 @@ Partial Public Class Form_refuge
             lbl_hint1.Visible = False
             ' The value's helps label tells how far its clues are unlocked. "2" shows the
             ' second clue and passes clicking on to the third box. "3" shows both extra clues and
-            ' locks the third box. Any other text leaves only the first clue shown, with the
+            ' locks both boxes. Any other text leaves only the first clue shown, with the
             ' second box clickable.
             If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
@@ -121,6 +121,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
             End If
@@ -139,6 +140,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
             End If
@@ -157,6 +159,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
             End If
@@ -175,6 +178,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
             End If
@@ -193,6 +197,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
             End If
@@ -213,6 +218,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
             End If
@@ -232,6 +238,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
             End If
@@ -249,6 +256,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
             End If
@@ -266,6 +274,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
             End If
@@ -283,6 +292,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
             End If
@@ -300,6 +310,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
             End If
@@ -317,6 +328,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
             End If

@@ -123,6 +123,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
             End If
@@ -143,6 +144,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
             End If
@@ -164,6 +166,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
             End If
@@ -185,6 +188,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
             End If
@@ -206,6 +210,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
             End If
@@ -227,6 +232,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
             End If
@@ -247,6 +253,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
             End If
@@ -268,6 +275,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
             End If
@@ -288,6 +296,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
             End If
@@ -308,6 +317,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
             End If
@@ -328,6 +338,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
             End If
@@ -348,6 +359,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
             End If

@@ -111,7 +111,7 @@ Partial Public Class Form_refuge
             lbl_hint1.Visible = False
             ' A helps label of "2" means the second clue has been revealed: its box is disabled
             ' and the third box becomes clickable. "3" means both extra clues have been revealed
-            ' and the third box is disabled. Any other text keeps the reset state, with only the
+            ' and both boxes are disabled. Any other text keeps the reset state, with only the
             ' first clue shown.
             If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
@@ -119,6 +119,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
             End If
@@ -136,6 +137,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
             End If
@@ -153,6 +155,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
             End If
@@ -170,6 +173,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
             End If
@@ -187,6 +191,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
             End If
@@ -206,6 +211,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
             End If
@@ -223,6 +229,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
             End If
@@ -240,6 +247,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
             End If
@@ -257,6 +265,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
             End If
@@ -274,6 +283,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
             End If
@@ -291,6 +301,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
             End If
@@ -310,6 +321,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
             End If

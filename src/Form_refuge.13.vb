@@ -53,7 +53,7 @@ Partial Public Class Form_refuge
             lbl_hint1.Visible = False
             ' The value's helps label holds how many picture clues have already been revealed for this
             ' value. With "2", clue 2 is shown, its button is locked and clue 3 is unlocked. With
-            ' "3", clues 2 and 3 are both shown and clue 3 is locked. Any other text, including
+            ' "3", clues 2 and 3 are both shown and both are locked. Any other text, including
             ' empty, leaves only clue 1 and the reset state above.
             If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
@@ -61,6 +61,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
             End If
@@ -79,6 +80,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
             End If
@@ -97,6 +99,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
             End If
@@ -115,6 +118,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
             End If
@@ -133,6 +137,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
             End If
@@ -153,6 +158,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
             End If
@@ -171,6 +177,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
             End If
@@ -189,6 +196,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
             End If
@@ -207,6 +215,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
             End If
@@ -225,6 +234,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
             End If
@@ -243,6 +253,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
             End If
@@ -262,6 +273,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
             End If

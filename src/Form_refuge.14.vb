@@ -103,7 +103,7 @@ Partial Public Class Form_refuge
             Value_current_lbl.Text = "1"
             Value1_que.Image = My.Resources.freedom1
             ' This re-enables the second hint even when Value12_pic was not the sender. Only the
-            ' "2" case below disables it again.
+            ' "2" and "3" cases below disable it again.
             Value2_que.Enabled = True
 
             ' lbl_hint1 is shown only for values 6 and 12, whose answers are two words. Every
@@ -111,13 +111,14 @@ Partial Public Class Form_refuge
             lbl_hint1.Visible = False
             ' With count "2", the second hint picture is shown and its box locked, and the third
             ' box is unlocked for the next hint. With count "3", both pictures are shown and the
-            ' third box is locked. In that case Value2_que keeps Enabled = True from above.
+            ' second and third boxes are locked.
             If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
                 Value2_que.Enabled = False
                 Value3_que.Enabled = True
             ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
             End If
@@ -137,6 +138,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
             End If
@@ -156,6 +158,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
             End If
@@ -175,6 +178,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
             End If
@@ -194,6 +198,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
             End If
@@ -216,6 +221,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
             End If
@@ -235,6 +241,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
             End If
@@ -254,6 +261,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
             End If
@@ -273,6 +281,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
             End If
@@ -292,6 +301,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
             End If
@@ -311,6 +321,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
             End If
@@ -331,6 +342,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
             End If

@@ -46,7 +46,7 @@ Partial Public Class Form_refuge
             ' lbl_hint1 is shown only for values 6 and 12, the two answers made of two words.
             lbl_hint1.Visible = False
             ' Restores progress. With "2" the second picture is shown, its box is locked and the
-            ' third box is opened. With "3" both pictures are shown and the third box is locked.
+            ' third box is opened. With "3" both pictures are shown and both boxes are locked.
             ' Other text leaves the covered pictures from above.
             If Value1_helps_lbl.Text = "2" Then
                 Value2_que.Image = My.Resources.freedom2
@@ -54,6 +54,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value1_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
             End If
@@ -71,6 +72,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
             End If
@@ -88,6 +90,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
             End If
@@ -105,6 +108,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
             End If
@@ -122,6 +126,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
             End If
@@ -139,6 +144,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
             End If
@@ -156,6 +162,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
             End If
@@ -173,6 +180,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
 
@@ -191,6 +199,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
             End If
@@ -208,6 +217,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
             End If
@@ -225,6 +235,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
             End If
@@ -242,6 +253,7 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
             End If
@@ -250,56 +262,68 @@ Partial Public Class Form_refuge
 
     ''' <summary>
     ''' Reveals the second picture of the current value and records "2" in that value's helps label,
-    ''' so returning to the tile restores it. Only after that does it open the third hint box. Does
-    ''' nothing when Value_current_lbl is not "1" to "12".
+    ''' so returning to the tile restores it, and locks its own box. Only after that does it open the
+    ''' third hint box. Does nothing when Value_current_lbl is not "1" to "12".
     ''' </summary>
     Private Sub Value2_que_Click(sender As Object, e As EventArgs) Handles Value2_que.Click
         If Value_current_lbl.Text = "1" Then
             Value2_que.Image = My.Resources.freedom2
+            Value2_que.Enabled = False
             Value1_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "2" Then
             Value2_que.Image = My.Resources.justice2
+            Value2_que.Enabled = False
             Value2_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "3" Then
             Value2_que.Image = My.Resources.equality2
+            Value2_que.Enabled = False
             Value3_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "4" Then
             Value2_que.Image = My.Resources.education2
+            Value2_que.Enabled = False
             Value4_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "5" Then
             Value2_que.Image = My.Resources.diversity2
+            Value2_que.Enabled = False
             Value5_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "6" Then
             Value2_que.Image = My.Resources.humanrights2
+            Value2_que.Enabled = False
             Value3_que.Enabled = True
             Value6_helps_lbl.Text = "2"
         ElseIf Value_current_lbl.Text = "7" Then
             Value2_que.Image = My.Resources.coexistence2
+            Value2_que.Enabled = False
             Value3_que.Enabled = True
             Value7_helps_lbl.Text = "2"
         ElseIf Value_current_lbl.Text = "8" Then
             Value2_que.Image = My.Resources.peace2
+            Value2_que.Enabled = False
             Value8_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "9" Then
             Value2_que.Image = My.Resources.love2
+            Value2_que.Enabled = False
             Value9_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "10" Then
             Value2_que.Image = My.Resources.safety2
+            Value2_que.Enabled = False
             Value10_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "11" Then
             Value2_que.Image = My.Resources.solidarity2
+            Value2_que.Enabled = False
             Value11_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         ElseIf Value_current_lbl.Text = "12" Then
             Value2_que.Image = My.Resources.movement2
+            Value2_que.Enabled = False
             Value12_helps_lbl.Text = "2"
             Value3_que.Enabled = True
         End If

@@ -129,8 +129,8 @@ Partial Public Class Form_refuge
             ElseIf Value1_helps_lbl.Text = "3" Then
                 Value3_que.Image = My.Resources.freedom3
                 Value2_que.Image = My.Resources.freedom2
-                ' With all three clues shown, the third button is locked. Value2_que keeps the
-                ' Enabled = True set earlier in this branch.
+                Value2_que.Enabled = False
+                ' With all three clues shown, the second and third buttons are locked.
                 Value3_que.Enabled = False
             End If
         ElseIf Value3_lbl.Text = "2" Then
@@ -153,6 +153,7 @@ Partial Public Class Form_refuge
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value3_que.Image = My.Resources.justice3
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Enabled = False
             End If
         ElseIf Value3_lbl.Text = "3" Then
@@ -172,6 +173,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
             End If
@@ -192,6 +194,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
             End If
@@ -212,6 +215,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
             End If
@@ -233,6 +237,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
             End If
@@ -253,6 +258,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
             End If
@@ -273,6 +279,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
             End If
@@ -293,6 +300,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
             End If
@@ -315,6 +323,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
             End If
@@ -335,6 +344,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
             End If
@@ -355,6 +365,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
             End If

@@ -163,9 +163,10 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
 
             ElseIf Value1_helps_lbl.Text = "3" Then
-                ' "3" means both extra hints are revealed, so both pictures load and the third
-                ' hint button locks.
+                ' "3" means both extra hints are revealed, so both pictures load and both hint
+                ' buttons lock.
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
 
                 Value3_que.Enabled = False
@@ -195,6 +196,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
 
                 Value3_que.Enabled = False
@@ -225,6 +227,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
 
                 Value3_que.Enabled = False
@@ -254,6 +257,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
 
                 Value3_que.Enabled = False
@@ -282,6 +286,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
 
                 Value3_que.Enabled = False
@@ -311,6 +316,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
 
                 Value3_que.Enabled = False
@@ -339,6 +345,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
 
                 Value3_que.Enabled = False
@@ -367,6 +374,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
 
                 Value3_que.Enabled = False
@@ -395,6 +403,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
 
 
@@ -424,6 +433,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
 
                 Value3_que.Enabled = False
@@ -452,6 +462,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
 
                 Value3_que.Enabled = False
@@ -481,6 +492,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
 
                 Value3_que.Enabled = False

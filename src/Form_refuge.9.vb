@@ -109,8 +109,9 @@ Partial Public Class Form_refuge
                 Value3_que.Enabled = True
 
             ElseIf Value1_helps_lbl.Text = "3" Then
-                ' "3" means all three clues are revealed, so slot 3 shows its image and is locked.
+                ' "3" means all three clues are revealed, so slots 2 and 3 show their images and are locked.
                 Value2_que.Image = My.Resources.freedom2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.freedom3
                 Value3_que.Enabled = False
 
@@ -134,6 +135,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value2_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.justice2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.justice3
                 Value3_que.Enabled = False
 
@@ -157,6 +159,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value3_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.equality2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.equality3
                 Value3_que.Enabled = False
 
@@ -180,6 +183,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value4_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.education2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.education3
                 Value3_que.Enabled = False
 
@@ -205,6 +209,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value5_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.diversity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.diversity3
                 Value3_que.Enabled = False
 
@@ -231,6 +236,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value6_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.humanrights2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.humanrights3
                 Value3_que.Enabled = False
 
@@ -256,6 +262,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value7_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.coexistence2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.coexistence3
                 Value3_que.Enabled = False
 
@@ -282,6 +289,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value8_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.peace2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.peace3
                 Value3_que.Enabled = False
 
@@ -306,6 +314,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value9_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.love2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.love3
                 Value3_que.Enabled = False
 
@@ -332,6 +341,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value10_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.safety2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.safety3
                 Value3_que.Enabled = False
 
@@ -358,6 +368,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value11_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.solidarity2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.solidarity3
                 Value3_que.Enabled = False
 
@@ -383,6 +394,7 @@ Partial Public Class Form_refuge
 
             ElseIf Value12_helps_lbl.Text = "3" Then
                 Value2_que.Image = My.Resources.movement2
+                Value2_que.Enabled = False
                 Value3_que.Image = My.Resources.movement3
                 Value3_que.Enabled = False
 
