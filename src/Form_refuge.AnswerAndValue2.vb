@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     Private Sub Values_answer_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Values_answer_btn.Click
         ' A guess counts only if it equals one of the three spellings stored by the picture

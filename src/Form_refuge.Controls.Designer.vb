@@ -1,5 +1,4 @@
 Partial Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

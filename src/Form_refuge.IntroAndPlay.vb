@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '------------------------------------

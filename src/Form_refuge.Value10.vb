@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Handles a click on tile 10. It marks the tile active, redraws every other tile from its

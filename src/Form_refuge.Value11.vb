@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Click handler for tile 11. All quiz state is kept as label text and compared as strings, so

@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Rebuilds the whole value board each time Value12_pic is clicked, then loads the value whose

@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Makes tile 1 the active tile. It redraws the other tiles, resets the hint boxes, loads the

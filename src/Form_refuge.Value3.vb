@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Makes the third tile the active one. Every other tile shows its solved picture or its

@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Clicking card 4 makes it the active card and loads the value it holds (Value4_lbl, "1" to

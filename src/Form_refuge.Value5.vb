@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Opens tile 5. It redraws the board, resets the clue boxes and answer box, then loads the

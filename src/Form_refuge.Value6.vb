@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Makes slot 6 the active value. It repaints every other slot by its solved flag and resets

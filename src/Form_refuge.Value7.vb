@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Click handler for tile 7. Value7_lbl holds a value number "1" to "12" that picks whose clues

@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits Form
 
     ''' <summary>
     ''' Selecting tile 8 redraws all the other tiles as solved or unsolved and resets the hint

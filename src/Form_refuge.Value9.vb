@@ -1,5 +1,4 @@
 Partial Public Class Form_refuge
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Prepares the form for the ninth slot. It redraws every other slot from its solved flag, then
