@@ -25,7 +25,7 @@ Partial Public Class Form_refuge
         End If
     End Sub
 
-    Private Sub Timer2_pointseffect_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2_startgame.Tick
+    Private Sub Timer2_startgame_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2_startgame.Tick
         '-----------------------------------------
         'Initialize questions effect in the form
         '-----------------------------------------
